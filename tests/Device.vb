@@ -1,5 +1,3 @@
-Imports System.Threading
-
 ''' <summary>
 ''' The device at the other end of the port: a socat pty pair, the program's end linked under /dev
 ''' so that Combo1 lists it, the device's end read and written by the tests.

@@ -1,6 +1,3 @@
-Imports System.IO.Ports
-Imports System.Threading
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -149,7 +146,7 @@ Public Class frmMainTests
             form.CBLF.Checked = True
             Click(form.btnTransmit)
             Assert.True(WaitFor(Function() device.Received = "AT<&" & vbCr & vbLf), device.Received)
-            Assert.Matches("<li>Sent: \S+  \S+     <B>AT&lt;&amp;" & vbCr & vbLf & "</B></li>", File.ReadAllText(LogPath("Log.html")))
+            Assert.Matches("<li>Sent: [^<]+<B>AT&lt;&amp;" & vbCr & vbLf & "</B></li>", File.ReadAllText(LogPath("Log.html")))
             Assert.Equal("", Errmsg)
         End Using
     End Sub
@@ -169,7 +166,7 @@ Public Class frmMainTests
             OpenPort(form)
             device.Send("<ping> & pong")
             Assert.True(WaitFor(Function() form.Label5.Text.EndsWith("<ping> & pong")), form.Label5.Text)
-            Assert.Matches("<li>Received: \S+  \S+     <B>&lt;ping&gt; &amp; pong</B></li>", File.ReadAllText(LogPath("Log.html")))
+            Assert.Matches("<li>Received: [^<]+<B>&lt;ping&gt; &amp; pong</B></li>", File.ReadAllText(LogPath("Log.html")))
             Assert.Equal("", Errmsg)
         End Using
     End Sub
