@@ -90,7 +90,6 @@ Namespace Global.System.IO.Ports
 
         Public Sub Write(ByVal data As String)
             Dim stream As FileStream = device
-            If stream Is Nothing Then Throw New InvalidOperationException("The port is closed.")
             Dim bytes As Byte() = Text.Encoding.ASCII.GetBytes(data)
             SyncLock stream
                 stream.Write(bytes, 0, bytes.Length)
