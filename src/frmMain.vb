@@ -11,18 +11,21 @@ Public Class frmMain
 
     ''' <summary>
     ''' SerialPort raises DataReceived on a worker thread, so all control and log work is marshalled
-    ''' to the UI thread through Label5.Invoke.
+    ''' to the UI thread through Label5.BeginInvoke.
     ''' </summary>
     Sub SerialPort_DataReceived(ByVal sender As System.Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort.DataReceived
         On Error GoTo L0
         ' ReadExisting returns everything buffered, which can be more than the
         ' ReceivedBytesThreshold that raised the event.
-        recStr = SerialPort.ReadExisting()
-        ' Invoke is synchronous, so both calls see this recStr before it is cleared below;
-        ' updateLog goes first so the file is written before the label changes.
-        Label5.Invoke(New myDelegate(AddressOf updateLog))
-        Label5.Invoke(New myDelegate(AddressOf updateLabel))
-        recStr = ""
+        ' BeginInvoke does not wait for the UI thread, which may itself wait in SerialPort.Close for
+        ' this handler. The UI thread sets recStr to the data read here for both calls and clears it
+        ' after them; updateLog goes first so the file is written before the label changes.
+        Label5.BeginInvoke(New Action(Of String)(Sub(data)
+                                                     recStr = data
+                                                     updateLog()
+                                                     updateLabel()
+                                                     recStr = ""
+                                                 End Sub), SerialPort.ReadExisting())
         Exit Sub
 L0:
         Errmsg = "Error receiving Data from Port"
@@ -328,6 +331,8 @@ L0:
         SerialPort.WriteTimeout = Convert.ToInt32(NumericUpDown3.Value)
         Exit Sub
 L0:
+        Errmsg = "Unable to Set Port 'WriteTimeout'"
+        RepErr()
     End Sub
 
     Private Sub btnToggle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnToggle.Click

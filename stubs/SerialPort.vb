@@ -29,13 +29,15 @@ Namespace Global.System.IO.Ports
         Public Property RtsEnable As Boolean
         Public Property DtrEnable As Boolean
         Public Property ReadTimeout As Integer = -1
-        Public Property WriteTimeout As Integer = -1
         Public Property ReceivedBytesThreshold As Integer = 1
 
         Private _StopBits As StopBits = StopBits.One
+        Private _WriteTimeout As Integer = -1
         ' The open device; Nothing while the port is closed. Its reader ends once it is replaced.
         Private device As FileStream
         Private ReadOnly received As New MemoryStream
+        ' The thread that reads the open device and raises DataReceived.
+        Private reader As Thread
 
         Private Structure PollFd
             Public fd As Integer
@@ -62,6 +64,17 @@ Namespace Global.System.IO.Ports
             End Set
         End Property
 
+        ''' <summary>Milliseconds, or -1 for none; 0 and other negatives are refused.</summary>
+        Public Property WriteTimeout As Integer
+            Get
+                Return _WriteTimeout
+            End Get
+            Set(ByVal value As Integer)
+                If value <= 0 AndAlso value <> -1 Then Throw New ArgumentOutOfRangeException("WriteTimeout")
+                _WriteTimeout = value
+            End Set
+        End Property
+
         Public ReadOnly Property IsOpen As Boolean
             Get
                 Return device IsNot Nothing
@@ -79,13 +92,16 @@ Namespace Global.System.IO.Ports
         Public Sub Open()
             Dim stream As New FileStream(PortName, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
             device = stream
-            Dim reader As New Thread(AddressOf Receive)
+            reader = New Thread(AddressOf Receive)
             reader.IsBackground = True
             reader.Start(stream)
         End Sub
 
+        ''' <summary>Closes the port and, unless called from a DataReceived handler, waits until the
+        ''' reader has ended, and with it any handler that runs.</summary>
         Public Sub Close()
             device = Nothing
+            If reader IsNot Nothing AndAlso reader IsNot Thread.CurrentThread Then reader.Join()
         End Sub
 
         Public Sub Write(ByVal data As String)

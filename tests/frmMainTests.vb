@@ -164,10 +164,23 @@ Public Class frmMainTests
     Public Sub ReceivedDataIsLoggedAndShown()
         Using form As frmMain = Shown()
             OpenPort(form)
+            form.TabControl1.SelectedTab = form.TabPage2
             device.Send("<ping> & pong")
             Assert.True(WaitFor(Function() form.Label5.Text.EndsWith("<ping> & pong")), form.Label5.Text)
             Assert.Matches("<li>Received: [^<]+<B>&lt;ping&gt; &amp; pong</B></li>", File.ReadAllText(LogPath("Log.html")))
+
+            ' Data arrives while the form is busy, then Close Port is clicked: Close waits for the
+            ' receive handler, which must not wait for the form. A hang is broken after five seconds.
+            device.Send("while closing")
+            Thread.Sleep(500)
+            Dim formThread As Thread = Thread.CurrentThread
+            Using watchdog As New Threading.Timer(Sub() formThread.Interrupt(), Nothing, 5000, Timeout.Infinite)
+                Click(form.btnToggle)
+            End Using
             Assert.Equal("", Errmsg)
+            Assert.Equal("Closed", form.Label10.Text)
+            Assert.True(WaitFor(Function() form.Label5.Text.EndsWith("while closing")), form.Label5.Text)
+            Assert.Contains("<B>while closing</B>", File.ReadAllText(LogPath("Log.html")))
         End Using
     End Sub
 
