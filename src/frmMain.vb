@@ -54,8 +54,8 @@ L0:
         Dim LocalStr As String = Text1.Text
         ' CR is added before LF, so with both boxes ticked "AT" is sent as "AT" & vbCr & vbLf,
         ' four characters.
-        If CBCR.Checked = True Then LocalStr &= vbCr Else LocalStr = LocalStr
-        If CBLF.Checked = True Then LocalStr &= vbLf Else LocalStr = LocalStr
+        If CBCR.Checked = True Then LocalStr &= vbCr
+        If CBLF.Checked = True Then LocalStr &= vbLf
         ' Transmit reports its own errors and returns, so the Sent entry below is written even
         ' when the port write failed.
         Transmit(LocalStr)
