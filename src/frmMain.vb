@@ -406,13 +406,9 @@ L0:
     End Sub
 
     Sub gfiles()
-        Dim SearchPattern As String = "*.html"
-        If SearchPattern.IndexOf("(") >= 0 Then
-            SearchPattern = SearchPattern.Substring(0, SearchPattern.IndexOf("("))
-        End If
         Combo7.Items.Clear()
         Dim di As System.IO.DirectoryInfo = New System.IO.DirectoryInfo(appPath)
-        Dim files As System.IO.FileInfo() = di.GetFiles(SearchPattern)
+        Dim files As System.IO.FileInfo() = di.GetFiles("*.html")
         For Each fi As System.IO.FileInfo In files
             Combo7.Items.Add(fi.Name)
         Next
