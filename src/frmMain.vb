@@ -2,8 +2,6 @@ Imports System.IO
 Imports System.IO.Ports
 
 Public Class frmMain
-    Delegate Sub myDelegate()
-
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Init()
         SuAll()
