@@ -107,11 +107,11 @@ L0:
         On Error GoTo L0
         OReport = appPath & "\" & Label14.Text
         Dim FS1 As New FileStream(OReport, FileMode.Open, FileAccess.Read)
-        Dim SW1 As New StreamReader(FS1)
-        iLine = SW1.ReadToEnd
+        Dim SR1 As New StreamReader(FS1)
+        iLine = SR1.ReadToEnd
         OFD.FileName = OReport
         wb.Navigate(OReport)
-        SW1.Close()
+        SR1.Close()
         Exit Sub
 L0:
         Errmsg = "Unable to Open the Log file - Does it exist ?"
